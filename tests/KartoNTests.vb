@@ -8,7 +8,7 @@ Public Class KartoNTests
     ''' Runs aktion once a form of type T is shown, from its next Paint: a message that the
     ''' form's message loop dispatches as it does a click.
     ''' </summary>
-    Private Shared Sub Leerlauf(Of T As Form)(ByVal aktion As Action(Of T))
+    Private Shared Sub WennGezeigt(Of T As Form)(ByVal aktion As Action(Of T))
         Dim suchen As EventHandler = Nothing
         suchen = Sub()
                      Dim fenster As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
@@ -30,7 +30,7 @@ Public Class KartoNTests
         Dim fehler As Exception = Nothing
         Dim programm As New Thread(Sub()
                                        Try
-                                           Leerlauf(schritt)
+                                           WennGezeigt(schritt)
                                            GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
                                        Catch ex As TargetInvocationException
                                            fehler = ex.InnerException
@@ -95,7 +95,7 @@ Public Class KartoNTests
         Dim offen As Boolean = False
         Starten(Sub(f)
                     For i As Integer = 1 To 2
-                        Leerlauf(Of Ende)(Sub(d)
+                        WennGezeigt(Of Ende)(Sub(d)
                                               If d.Modal Then gefragt += 1
                                               d.NeinButton.PerformClick()
                                           End Sub)
@@ -113,7 +113,7 @@ Public Class KartoNTests
         Dim hauptfenster As Form1 = Nothing
         Starten(Sub(f)
                     hauptfenster = f
-                    Leerlauf(Of Ende)(Sub(d) d.JaButton.PerformClick())
+                    WennGezeigt(Of Ende)(Sub(d) d.JaButton.PerformClick())
                     f.BeendenToolStripMenuItem.PerformClick()
                 End Sub)
         Assert.True(hauptfenster.IsDisposed)
@@ -151,7 +151,7 @@ Public Class KartoNTests
     Public Sub ÜberKartoN_ShowsProductNameAndVersion()
         Dim texte As String() = Nothing
         Starten(Sub(f)
-                    Leerlauf(Of AboutBox1)(Sub(a)
+                    WennGezeigt(Of AboutBox1)(Sub(a)
                                                texte = {a.Text, a.LabelProductName.Text, a.LabelVersion.Text}
                                                a.OKButton.PerformClick()
                                                f.Close()
