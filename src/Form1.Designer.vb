@@ -30,7 +30,7 @@ Partial Class Form1
         Me.GrösseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.X26x16ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.X23x18ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.X22x15ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ArnoldToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FleischmannToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.X50x25ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -88,7 +88,7 @@ Partial Class Form1
         '
         'ToolStripMenuItem3
         '
-        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.X23x18ToolStripMenuItem, Me.X26x16ToolStripMenuItem})
+        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.X22x15ToolStripMenuItem, Me.X26x16ToolStripMenuItem})
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(152, 22)
         Me.ToolStripMenuItem3.Text = "< 100 mm"
@@ -99,11 +99,11 @@ Partial Class Form1
         Me.X26x16ToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
         Me.X26x16ToolStripMenuItem.Text = "90x26x16"
         '
-        'X23x18ToolStripMenuItem
+        'X22x15ToolStripMenuItem
         '
-        Me.X23x18ToolStripMenuItem.Name = "X23x18ToolStripMenuItem"
-        Me.X23x18ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.X23x18ToolStripMenuItem.Text = "85x22x15"
+        Me.X22x15ToolStripMenuItem.Name = "X22x15ToolStripMenuItem"
+        Me.X22x15ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.X22x15ToolStripMenuItem.Text = "85x22x15"
         '
         'ArnoldToolStripMenuItem
         '
@@ -285,7 +285,7 @@ Partial Class Form1
     Friend WithEvents ÜberKartoNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents X26x16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents X23x18ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X22x15ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArnoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FleischmannToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents X50x25ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -61,7 +61,7 @@ Public Class Form1
         ÜberKartoNToolStripMenuItem.Text = "Über Karto-N"
     End Sub
 
-    Private Sub X23x18ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles X23x18ToolStripMenuItem.Click
+    Private Sub X22x15ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles X22x15ToolStripMenuItem.Click
         Vlm104x22x18.Show()
     End Sub
 End Class

@@ -123,7 +123,7 @@ Public Class KartoNTests
     Public Sub GrösseEntries_OpenTheirWindowsAsChildrenOfMainWindow()
         Dim kinder As New List(Of Form)
         Starten(Sub(f)
-                    For Each eintrag As ToolStripMenuItem In {f.X26x16ToolStripMenuItem, f.X23x18ToolStripMenuItem, f.X50x25ToolStripMenuItem1}
+                    For Each eintrag As ToolStripMenuItem In {f.X26x16ToolStripMenuItem, f.X22x15ToolStripMenuItem, f.X50x25ToolStripMenuItem1}
                         eintrag.PerformClick()
                         kinder.Add(f.ActiveMdiChild)
                         f.ActiveMdiChild.Close()
